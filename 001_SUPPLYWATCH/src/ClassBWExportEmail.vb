@@ -89,7 +89,7 @@ Public Class ClassBWExportEmail
             If test Then
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Fehler in Send_EMail")
             End If
-            ClassLogger.Add("ACHTUNG_ FEHLERAUSNAHME", "Fehler in Send_EMail.", ex)
+            ClassLoggerSW.Add("ACHTUNG_ FEHLERAUSNAHME", "Fehler in Send_EMail.", ex)
             Return False
         End Try
 

@@ -92,7 +92,6 @@ Partial Class frmUser
         '
         'TBUSER_RECHTEBindingNavigator
         '
-        Me.TBUSER_RECHTEBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.TBUSER_RECHTEBindingNavigator.BindingSource = Me.TBUSER_RECHTEBindingSource
         Me.TBUSER_RECHTEBindingNavigator.CountItem = Me.BindingNavigatorCountItem
         Me.TBUSER_RECHTEBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
@@ -203,6 +202,7 @@ Partial Class frmUser
         '
         'TBUSER_RECHTEDataGridView
         '
+        Me.TBUSER_RECHTEDataGridView.AllowUserToAddRows = False
         Me.TBUSER_RECHTEDataGridView.AllowUserToOrderColumns = True
         DataGridViewCellStyle1.BackColor = System.Drawing.Color.Cyan
         Me.TBUSER_RECHTEDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle1
