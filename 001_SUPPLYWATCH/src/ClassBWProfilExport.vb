@@ -131,13 +131,6 @@ Public Class ClassBWProfilExport
                     If xnSettingsRoot Is Nothing Then
                         Return False
                     Else
-                        ' The name moves into the original before writing. That way the success
-                        ' message and the next lookup use the new name.
-                        _originalProfilname = _profilname
-                        _originalSQLAnweisung = _SQLAnweisung
-                        _originaldays = _days
-                        _originalemailbest = _emailbest
-
                         ' Every attribute must already exist on the element. A missing one yields
                         ' Nothing, the assignment throws, the catch reports it, and the file is
                         ' left unwritten.
@@ -161,6 +154,26 @@ Public Class ClassBWProfilExport
                         ' Rewrites the whole settings file. Other profiles are written back
                         ' exactly as they were loaded.
                         xDocSettings.Save(My.Settings.conFile_Reporting)
+
+                        ' Only once the file is written do the originals take the saved values. That
+                        ' way the success message and the next lookup use the new name, and a failed
+                        ' write leaves the originals as they were.
+                        _originalProfilname = _profilname
+                        _originalSQLAnweisung = _SQLAnweisung
+                        _originaldays = _days
+                        _originalFormat = _Format
+                        _originalPath = _Path
+                        _originalEmail = _Email
+                        _originalEmailto = _Emailto
+                        _originalEmailBetreff = _EmailBetreff
+                        _originalEmailBody = _EmailBody
+                        _originalemailfrom = _emailfrom
+                        _originalEmailAbsender = _EmailAbsender
+                        _originalemailsmtp = _emailsmtp
+                        _originalemailuser = _emailuser
+                        _originalemailPW = _emailPW
+                        _originalemailbest = _emailbest
+                        _originallastExport = _lastExport
                         _saved = True
 
                         If mitMeldung Then MsgBox("Das Profil '" & _originalProfilname & "' wurde erfolgreich gespeichert.", MsgBoxStyle.Information, "Profil gespeichert")

@@ -131,6 +131,8 @@ Public Class ClassLoggerSW
 
     Private Shared Function OpenFile()
         Try
+            ' Releases a writer that a failed write left open, so the file can be opened again.
+            CloseFile()
             ' VB treats Nothing and "" as equal here, so before Init no writer is opened and False
             ' is returned.
             If DateiSpeicherort <> Nothing Then
@@ -154,8 +156,9 @@ Public Class ClassLoggerSW
 
     Private Shared Function OpenFile(DateiSpeicherort As String, DateiPrefix As String)
         Try
-            If DateiSpeicherort <> Nothing And CheckIsLogWritable() Then
-                Dim tmp_Dateipfadname As String = Dateiname
+            CloseFile()
+            If DateiSpeicherort <> Nothing Then
+                Dim tmp_Dateipfadname As String = DateiSpeicherort & "\" & DateiPrefix & DateTime.Now.ToString("yyyy_MM_dd") & ".txt"
 
                 My.Computer.FileSystem.WriteAllText(tmp_Dateipfadname, String.Empty, True)
                 StreamWriter = New StreamWriter(tmp_Dateipfadname, True, System.Text.Encoding.UTF8)

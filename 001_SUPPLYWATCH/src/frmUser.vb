@@ -10,6 +10,10 @@ Public Class frmUser
             If Not Me.MyDataset.TBUSER_RECHTE.GetChanges Is Nothing Then
                 Me.Validate()
                 Me.MyDataset.TBUSER_RECHTE.GEAENDERTWERColumn.DefaultValue = Environment.UserName
+                ' The default only reaches rows added later, so edited rows take the user here.
+                For Each row As DataRow In Me.MyDataset.TBUSER_RECHTE.Select("", "", DataViewRowState.ModifiedCurrent)
+                    row(Me.MyDataset.TBUSER_RECHTE.GEAENDERTWERColumn) = Environment.UserName
+                Next
                 Me.TBUSER_RECHTEBindingSource.EndEdit()
                 Me.TBUSER_RECHTETableAdapter.Update(Me.MyDataset.TBUSER_RECHTE)
                 MsgBox("Daten erfolgreich gespeichert!", MsgBoxStyle.Information, "Erfolgsmeldung:")

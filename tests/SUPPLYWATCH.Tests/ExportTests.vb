@@ -39,6 +39,7 @@ Public Class ExportTests
         Dim profil = Toner()
         Assert.True(profil.IsSaved)
         profil.Days = "14"
+        profil.Format = "xlsx"
         Assert.False(profil.IsSaved)
         Assert.True(profil.HasChanges)
         Assert.True(profil.Save(False))
@@ -54,7 +55,7 @@ Public Class ExportTests
 
         profil.Days = "30"
         profil.SetBackToOriginal()
-        Assert.Equal("14", profil.Days)
+        Assert.Equal({"14", "xlsx"}, {profil.Days, profil.Format})
         Assert.False(profil.HasChanges)
         Assert.False(profil.IsSaved)
     End Sub
@@ -149,6 +150,8 @@ Public Class ExportTests
     Public Sub LogInAFolderThatCannotBeWrittenWritesNothing()
         Assert.ThrowsAny(Of Exception)(Sub() ClassLoggerSW.Init("/proc", "SW_"))
         Assert.False(ClassLoggerSW.CheckIsLogWritable())
+        Assert.True(ClassLoggerSW.CheckIsLogWritable(Folder, "Check_"))
+        Assert.True(File.Exists(Path.Combine(Folder, "Check_" & Date.Now.ToString("yyyy_MM_dd") & ".txt")))
         ClassLoggerSW.Add("eins")
         ClassLoggerSW.Add("Klasse", "vier", New InvalidOperationException("kaputt"))
         Assert.Empty(Directory.GetFiles("/proc", "SW_*"))

@@ -59,7 +59,7 @@ Public Class UserRightsTests
                 form.TBUSER_RECHTEBindingNavigatorSaveItem.PerformClick()
             End Sub)
         Assert.Equal({"Erfolgsmeldung:", "Erfolgsmeldung:"}, captions)
-        Assert.Equal({"anne"}, Execute("SELECT USR_NAME FROM TBUSER_RECHTE"))
+        Assert.Equal({"anne|" & Environment.UserName}, Execute("SELECT USR_NAME, GEAENDERTWER FROM TBUSER_RECHTE"))
     End Sub
 
     <Fact>
