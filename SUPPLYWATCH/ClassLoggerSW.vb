@@ -26,11 +26,8 @@ Public Class ClassLoggerSW
         ' file of the day Init ran.
         Dateiname = DateiSpeicherort & "\" & DateiPrefix & DateTime.Now.ToString("yyyy_MM_dd") & ".txt"
 
-        If Not _Helper.FileExists(DateiSpeicherort & "\" & DateiPrefix & DateTime.Now.ToString("yyyy_MM_dd") & ".txt") Then
+        If Not _Helper.FileExists(Dateiname) Then
             My.Computer.FileSystem.WriteAllText(Dateiname, String.Empty, False)
-        End If
-
-        If Not appendFile Then
         End If
 
         CheckIsLogWritable()
@@ -136,12 +133,10 @@ Public Class ClassLoggerSW
             ' VB treats Nothing and "" as equal here, so before Init no writer is opened and False
             ' is returned.
             If DateiSpeicherort <> Nothing Then
-                Dim tmp_Dateipfadname As String = Dateiname
-
                 ' Appending an empty string creates the file if it is missing without touching
                 ' existing content. Any path error is caught below and becomes False.
-                My.Computer.FileSystem.WriteAllText(tmp_Dateipfadname, String.Empty, True)
-                StreamWriter = New StreamWriter(tmp_Dateipfadname, True, System.Text.Encoding.UTF8)
+                My.Computer.FileSystem.WriteAllText(Dateiname, String.Empty, True)
+                StreamWriter = New StreamWriter(Dateiname, True, System.Text.Encoding.UTF8)
             End If
 
             If StreamWriter IsNot Nothing Then
