@@ -6,8 +6,8 @@ Imports System.Net.Mail
 ''' </summary>
 Public Class ClassBWExportEmail
 #Region "Declarations"
-    Dim Message As New System.Net.Mail.MailMessage
-    Dim Attach As Net.Mail.Attachment
+    Dim Message As New MailMessage
+    Dim Attach As Attachment
     Dim SmtpUser As New Net.NetworkCredential
     Dim Smtp As New SmtpClient
 #End Region
@@ -24,20 +24,20 @@ Public Class ClassBWExportEmail
     End Function
 
     Public Function WeitereEmpfänger(ByVal Addresses As String) As String
-        Dim dummy As String = ""
+        Dim ccAddresses As String = ""
 
         ' Add(String) accepts a comma-separated list. The returned text lists every copy address
         ' added so far, not only this call's.
         Message.CC.Add(Addresses)
  
         For i As Integer = 0 To Message.CC.Count - 1
-            dummy &= Message.CC.Item(i).Address & "; "
+            ccAddresses &= Message.CC.Item(i).Address & "; "
         Next
 
         ' Drops the trailing separator. With no copies, the result is an empty string.
-        If dummy.EndsWith("; ") Then dummy = dummy.Substring(0, dummy.Length - 2)
+        If ccAddresses.EndsWith("; ") Then ccAddresses = ccAddresses.Substring(0, ccAddresses.Length - 2)
 
-        Return dummy
+        Return ccAddresses
     End Function
 
     Public Function Nachricht(ByVal Betreff As String, ByVal Text As String) As MailMessage
