@@ -217,7 +217,6 @@ Public Class ClassBWProfilExport
         _emailPW = _originalemailPW
         _emailbest = _originalemailbest
         _lastExport = _originallastExport
-        _originalProfilname = _profilname
     End Sub
 
     ''' <summary>
